@@ -15,7 +15,7 @@ Partial Public Class frmMain
     ''' once.
     ''' </summary>
     Private Sub LoadListesCarsAndTracks()
-        Dim sCars As String() = IO.Directory.GetDirectories(SetupsPath)
+        Dim sCars As String() = IO.Directory.GetDirectories(Setup.SetupsPath)
         For Each F As String In sCars
             Dim sCar As String = IO.Path.GetFileName(F)
             If Not Cars.Contains(sCar) Then
@@ -99,10 +99,10 @@ Partial Public Class frmMain
         ' to the same list.
         lbSetups.Items.Clear()
         If cboTracks.SelectedItem.ToString <> "Tous" Then
-            Dim Folder As String = SetupsPath & "\" & Car & "\" & Track
+            Dim Folder As String = Setup.SetupsPath & "\" & Car & "\" & Track
             LoadListSetupsFile(Folder)
         Else
-            For Each Item As String In IO.Directory.GetDirectories(SetupsPath & "\" & Car)
+            For Each Item As String In IO.Directory.GetDirectories(Setup.SetupsPath & "\" & Car)
                 LoadListSetupsFile(Item)
             Next
         End If
