@@ -200,7 +200,9 @@ Partial Public Class frmMain
                         If ShowNotAvailableSetupsItems Or Main.CurrentSetup.SetupData.Items.ContainsKey(NomItem) Then
                             Dim Combo As ComboBox = CType(Ctrl, ComboBox)
                             Dim Index As Integer = Me.TryToGetKeyINI(Of Integer)(Main.SetupDataINI, NomItem, "VALUE", clsFileINI.NullValueINI.NotAllow)
-                            If Combo.Items.Count - 1 < Index Then Index = 0
+                            ' An index past the last option falls back to the first one, or to no
+                            ' selection when the list is empty.
+                            If Combo.Items.Count - 1 < Index Then Index = Math.Min(0, Combo.Items.Count - 1)
                             ' The model receives the index after the fallback, so it matches what
                             ' the list shows.
                             If Main.CurrentSetup.SetupData.Items.ContainsKey(NomItem) Then Main.CurrentSetup.SetupData.Item(NomItem).Value = Index

@@ -3,8 +3,8 @@
 
 ''' <summary>
 ''' Données d'un test : deux voitures au nom unique sous Setup.SetupsPath (voiture1 : monza et spa,
-''' voiture2 : monza), et les formulaires ouverts. Dispose ferme les formulaires et retire tout ce que
-''' le test a écrit, dossier Setups compris s'il l'a créé.
+''' voiture2 : monza), les fichiers système et les formulaires ouverts. Dispose ferme les formulaires
+''' et retire tout ce que le test a écrit, dossier Setups compris s'il l'a créé.
 ''' </summary>
 Public Class DonneesTest
     Implements IDisposable
@@ -28,6 +28,13 @@ Public Class DonneesTest
         For Each piste As String In {Voiture1 & "/monza", Voiture1 & "/spa", Voiture2 & "/monza"}
             Directory.CreateDirectory(Path.Combine(Racine, piste))
         Next
+        ' Le programme lit ses fichiers système dans Application.StartupPath, ici le dossier de l'hôte
+        ' de test : GenericSysSetup.ini y est copié le temps du test.
+        Dim generique As String = Path.Combine(Application.StartupPath, Main.GENERICSYSSETUP_INI)
+        If Not File.Exists(generique) Then
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Main.GENERICSYSSETUP_INI), generique)
+            _Fichiers.Add(generique)
+        End If
         ' Le programme remplit ces listes une fois par processus ; chaque test repart de zéro.
         Main.Cars.Clear()
         Main.Tracks.Clear()
