@@ -213,8 +213,9 @@ Public Class clsFileINI
     Private Sub Save()
         Dim aStreamWriter As System.IO.StreamWriter
         aStreamWriter = Nothing
-        ' The file is written under the application's startup folder.
-        Dim s As String = System.Windows.Forms.Application.StartupPath & "\" & _strFileName
+        ' A bare file name is written under the application's startup folder, a rooted one where it
+        ' is.
+        Dim s As String = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, _strFileName)
         aStreamWriter = New System.IO.StreamWriter(s, False, _TextEncoding)
         Try
             Dim Key As Object

@@ -87,6 +87,8 @@ Partial Public Class frmMain
         Dim sSetup As String = lbSetups.SelectedItem.ToString
 
         LoadSetupData2(sSetup)
+        btnEnregistrer.Enabled = True
+        btnEnregistrerSous.Enabled = True
     End Sub
 
     Private Sub LoadSetups()

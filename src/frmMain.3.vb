@@ -83,6 +83,7 @@ Partial Public Class frmMain
     Private Sub InitSetupControls2(ByVal CarName As String)
         Dim NbValeurs As Integer
         Me.Cursor = Cursors.WaitCursor
+        Main.AvailableSetupsItemsForCurrentCar.Clear()
         Main.CurrentSetup = New Setup(CarName)
         Main.CurrentSetup.SetupData = New SetupData()
         Dim FichierINI As String = Me.TryToGetKeyINI(Of String)(Main.SysCarsINI, CarName, "File_INI", clsFileINI.NullValueINI.NotAllow)
@@ -96,6 +97,7 @@ Partial Public Class frmMain
             If Donnees <> Nothing Then
                 Valeurs = Donnees.Split(";"c)
                 NbValeurs = Valeurs.Length
+                Main.AvailableSetupsItemsForCurrentCar.Add(NomItem)
                 Main.CurrentSetup.SetupData.Add(NouvelItem)
             End If
             For Each Ctrl As Control In GroupBox1.Controls
@@ -281,6 +283,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnEnregistrer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEnregistrer.Click
+        SaveSetupsData(Main.SetupDataINI)
     End Sub
 
     Private Sub btnEnregistrerSous_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEnregistrerSous.Click
