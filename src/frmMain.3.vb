@@ -291,6 +291,23 @@ Partial Public Class frmMain
             Dim NomSetup As String = lbSetups.SelectedItem.ToString()
             Dim InfoSetup As New SetupFileInfo(NomSetup)
         End If
+        Dim f As New frmSaveAs(Main.CurrentSetup)
+        Dim r As DialogResult = f.ShowDialog()
+        If r <> Windows.Forms.DialogResult.OK Then Exit Sub
+        For Each Circuit As String In f.cboTracks.Items
+            ' "Tous" stands for every track listed after it; another choice keeps only that track.
+            If Circuit = "Tous" Or (f.cboTracks.SelectedIndex > 0 And Circuit <> f.cboTracks.SelectedItem.ToString) Then Continue For
+            Dim Dossier As String = Setup.SetupsPath & "\" & Main.CurrentSetup.CarName & "\" & Circuit
+            Dim Fichier As String = Dossier & "\" & f.tbSetupFile.Text.Replace("{véhivule}", Main.CurrentSetup.CarName).Replace("{circuit}", Circuit)
+            IO.Directory.CreateDirectory(Dossier)
+            ' An existing file is overwritten, or first renamed through frmRenommer; Annuler skips
+            ' this track.
+            If IO.File.Exists(Fichier) And f.RadioButton2.Checked Then
+                If New frmRenommer(New SetupFileInfo(Fichier)).ShowDialog() <> Windows.Forms.DialogResult.OK Then Continue For
+            End If
+            SaveSetupsData(Fichier)
+        Next
+        LoadSetups()
     End Sub
 
     ''' <summary>

@@ -35,6 +35,7 @@ Public Class frmSaveAs
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         If cboTracks.SelectedIndex >= 0 Then
+            If _AutoPrefixe Then AutoPrefixe()
             Exit Sub
         End If
 
