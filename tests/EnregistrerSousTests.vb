@@ -54,12 +54,15 @@ Public Class EnregistrerSousTests
         Assert.Equal(55, Fuel(existant))
 
         D.EcrireSetup(D.Voiture1, "spa", "copie.ini", "FUEL=5")
+        Dim nomPropose As String = Nothing
         DonneesTest.SurDialogue("frmRenommer",
             Sub(dialogue As Form)
+                nomPropose = DirectCast(dialogue, frmRenommer).tbSetupFile.Text
                 DirectCast(dialogue, frmRenommer).tbSetupFile.Text = "ancienne.ini"
                 DirectCast(dialogue, frmRenommer).btnOK.PerformClick()
             End Sub)
         EnregistrerSous("spa", "copie.ini", renommer:=True)
+        Assert.Equal("copie.ini", nomPropose)
         Assert.Equal(5, Fuel(D.Chemin(D.Voiture1, "spa", "ancienne.ini")))
         Assert.Equal(55, Fuel(existant))
     End Sub
