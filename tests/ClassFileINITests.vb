@@ -1,18 +1,67 @@
 Public Class ClassFileINITests
+    Implements IDisposable
+
+    Private ReadOnly Fichier As String = Path.Combine(Path.GetTempPath(), "test_" & Guid.NewGuid().ToString("N") & ".ini")
+
+    Private Function Lire(texte As String) As clsFileINI
+        File.WriteAllText(Fichier, texte, Encoding.Unicode)
+        Return New clsFileINI(Fichier)
+    End Function
+
+    <Fact>
+    Public Sub UneLigneSeCoupeALaPremiereEgaliteEtLesLignesMalFormeesFontEchouerLaLecture()
+        Assert.Equal("b=c", Lire("[S]" & vbLf & "a=b=c" & vbLf).GetValueINI(Of String)("S", "a"))
+        Assert.ThrowsAny(Of Exception)(Sub() Lire("[S]" & vbLf & "sans egal" & vbLf))
+        Assert.ThrowsAny(Of Exception)(Sub() Lire("a=b" & vbLf & "[S]" & vbLf))
+        Assert.ThrowsAny(Of Exception)(Sub() Call New clsFileINI.Section().SetKey("a=b", "c"))
+    End Sub
+
+    <Fact>
+    Public Sub GetValueINISelonLaCleAbsenteOuLaValeurInconvertible()
+        Dim ini As clsFileINI = Lire("[S]" & vbLf & "n=abc" & vbLf)
+        Assert.Throws(Of INIExceptionUnableToGetValue)(Sub() ini.GetValueINI(Of String)("S", "absente"))
+        Dim nul As clsFileINI.NullValueINI = clsFileINI.NullValueINI.Allow
+        Assert.Null(ini.GetValueINI(Of String)("S", "absente", nul))
+        Assert.Equal(clsFileINI.NullValueINI.IsNull, nul)
+        Assert.Throws(Of INIExceptionUnableToConvertValue)(Sub() ini.GetValueINI(Of Integer)("S", "n"))
+        Assert.Equal(7, ini.GetValueINI("S", "absente", 7))
+    End Sub
+
+    <Fact>
+    Public Sub ChaqueChangementEstEcritEtSeRelit()
+        Dim ini As New clsFileINI(Fichier)
+        ini.SetValueINI("S", "a", 1)
+        ini.SetValueINI("S", "b", 2)
+        ini.AddSection("T")
+        Assert.Equal(2, New clsFileINI(Fichier).GetValueINI(Of Integer)("S", "b"))
+        Assert.Contains("[T]", File.ReadAllText(Fichier))
+
+        ini.RemoveSection("T")
+        ini.RemoveKey("S", "a")
+        Dim relu As New clsFileINI(Fichier)
+        Assert.Throws(Of INIExceptionUnableToGetValue)(Sub() relu.GetValueINI(Of Integer)("S", "a"))
+        Assert.Equal(2, relu.GetValueINI(Of Integer)("S", "b"))
+        Assert.DoesNotContain("[T]", File.ReadAllText(Fichier))
+
+        ' Une section laissée vide disparaît.
+        ini.RemoveKey("S", "b")
+        Assert.DoesNotContain("[S]", File.ReadAllText(Fichier))
+    End Sub
 
     <Fact>
     Public Sub UnNomSimpleSEcritSousLeDossierDuProgrammeUnCheminCompletLaOuIlEst()
-        Dim nom As String = "test_" & Guid.NewGuid().ToString("N") & ".ini"
-        Dim complet As String = Path.Combine(Path.GetTempPath(), nom)
+        Dim nom As String = Path.GetFileName(Fichier)
         Try
             Call New clsFileINI(nom).AddSection("S")
-            Call New clsFileINI(complet).AddSection("S")
+            Call New clsFileINI(Fichier).AddSection("S")
             Assert.True(File.Exists(Path.Combine(Application.StartupPath, nom)))
-            Assert.True(File.Exists(complet))
+            Assert.True(File.Exists(Fichier))
         Finally
             File.Delete(Path.Combine(Application.StartupPath, nom))
-            File.Delete(complet)
         End Try
     End Sub
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(Fichier)
+    End Sub
 End Class
