@@ -247,7 +247,7 @@ Public Class clsFileINI
         Dim read As New System.IO.StreamReader(System.IO.File.Open(fileName, IO.FileMode.OpenOrCreate), _TextEncoding)
         _read = read.ReadToEnd
 
-        Dim arrstr() As String = _read.Split(New Char() {CChar(newline), Convert.ToChar(10)})
+        Dim arrstr() As String = _read.Split(New Char() {Convert.ToChar(13), Convert.ToChar(10)})
 
         Dim CurrentSection As String = ""
         For o As Integer = 0 To arrstr.Length - 1

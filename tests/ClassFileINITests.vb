@@ -9,7 +9,10 @@ Public Class ClassFileINITests
     End Function
 
     <Fact>
-    Public Sub UneLigneSeCoupeALaPremiereEgaliteEtLesLignesMalFormeesFontEchouerLaLecture()
+    Public Sub LesLignesFinissentEnCROuLFSeCoupentALaPremiereEgaliteEtLesMalFormeesFontEchouerLaLecture()
+        Dim crlf As clsFileINI = Lire("[FUEL]" & vbCrLf & "VALUE=22" & vbCrLf & "[WING_1]" & vbCrLf & "VALUE=3" & vbCrLf)
+        Assert.Equal(22, crlf.GetValueINI(Of Integer)("FUEL", "VALUE"))
+        Assert.Equal(3, crlf.GetValueINI(Of Integer)("WING_1", "VALUE"))
         Assert.Equal("b=c", Lire("[S]" & vbLf & "a=b=c" & vbLf).GetValueINI(Of String)("S", "a"))
         Assert.ThrowsAny(Of Exception)(Sub() Lire("[S]" & vbLf & "sans egal" & vbLf))
         Assert.ThrowsAny(Of Exception)(Sub() Lire("a=b" & vbLf & "[S]" & vbLf))
