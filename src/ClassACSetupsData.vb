@@ -135,7 +135,7 @@ Public Class OldSetupSys
             _Sections.Add(Keys)
             _SectionsIndex.Add(SectionName)
         Else
-            Throw New Exception(String.Format("La section {0} existe déja et ne peux pas être ajouté", Keys.SectionName))
+            Throw New Exception(String.Format("La section {0} existe déja et ne peux pas être ajouté", SectionName))
         End If
     End Sub
     Default Public ReadOnly Property Item(ByVal SectionName As String, ByVal KeyName As String) As OldSetupSysKey

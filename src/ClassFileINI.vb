@@ -161,8 +161,9 @@ Public Class clsFileINI
         Dim GetData As T = Nothing
         Try
             ' Convert.ChangeType parses with the current culture, so a decimal separator that is
-            ' valid in one locale may fail in another.
-            GetData = CType(Convert.ChangeType(obj, _Type), T)
+            ' valid in one locale may fail in another. A missing key allowed as null returns the
+            ' default of T.
+            If obj IsNot Nothing Then GetData = CType(Convert.ChangeType(obj, _Type), T)
         Catch ex As Exception
             Throw New INIExceptionUnableToConvertValue("INI Error Exception : La valeur obtenue ne peux pas être convertie vers le type attendue !")
         End Try
@@ -213,9 +214,8 @@ Public Class clsFileINI
     Private Sub Save()
         Dim aStreamWriter As System.IO.StreamWriter
         aStreamWriter = Nothing
-        ' A bare file name is written under the application's startup folder, a rooted one where it
-        ' is.
-        Dim s As String = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, _strFileName)
+        ' The file is written where it was read, a bare file name in the working folder.
+        Dim s As String = _strFileName
         aStreamWriter = New System.IO.StreamWriter(s, False, _TextEncoding)
         Try
             Dim Key As Object
@@ -233,7 +233,10 @@ Public Class clsFileINI
             aStreamWriter.Flush()
             aStreamWriter.Close()
         Catch ex As Exception
-            ' Any write error surfaces as a bare IOException without the original exception.
+            ' The file is closed first, so it stays free for the next save or load. A write error
+            ' surfaces as a bare IOException without the original exception, unless closing fails
+            ' again with its own.
+            aStreamWriter.Close()
             Throw New System.IO.IOException
         End Try
     End Sub
@@ -244,8 +247,11 @@ Public Class clsFileINI
 
         Dim _read As String
         Dim s As String = System.Windows.Forms.Application.StartupPath & "\" & _strFileName
-        Dim read As New System.IO.StreamReader(System.IO.File.Open(fileName, IO.FileMode.OpenOrCreate), _TextEncoding)
+        ' Opened for reading only, so a read-only file, or one in a read-only folder, loads too.
+        Dim read As New System.IO.StreamReader(System.IO.File.Open(fileName, IO.FileMode.OpenOrCreate, IO.FileAccess.Read), _TextEncoding)
         _read = read.ReadToEnd
+        ' Closed before parsing, so a malformed line leaves the file free.
+        read.Close()
 
         Dim arrstr() As String = _read.Split(New Char() {Convert.ToChar(13), Convert.ToChar(10)})
 
@@ -274,9 +280,6 @@ Public Class clsFileINI
 
 
         _strFileName = fileName
-
-
-        read.Close()
 
     End Sub
 

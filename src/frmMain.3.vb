@@ -161,8 +161,9 @@ Partial Public Class frmMain
                             If ShowNotAvailableSetupsItems Or Main.AvailableSetupsItemsForCurrentCar.Contains(NomItem) Then
                                 Dim Combo As ComboBox = CType(Ctrl, ComboBox)
                                 Dim Index As Integer = Me.TryToGetKeyINI(Of Integer)(Main.SetupDataINI, NomItem, "VALUE", clsFileINI.NullValueINI.NotAllow)
-                                ' An index past the last option falls back to the first one.
-                                If Combo.Items.Count - 1 < Index Then Index = 0
+                                ' An index past the last option falls back to the first one, or to
+                                ' no selection when the list is empty.
+                                If Combo.Items.Count - 1 < Index Then Index = Math.Min(0, Combo.Items.Count - 1)
                                 Combo.SelectedIndex = Index
                             End If
                         End If
@@ -230,14 +231,14 @@ Partial Public Class frmMain
                                 ' Convert.ToInt32 rounds the decimal to the nearest integer, with
                                 ' halves going to the even number.
                                 Dim Valeur As Integer = Convert.ToInt32(Num.Value)
-                                SetupDataINI.SetValueINI(NomItem, "VALUE", Valeur)
+                                If Not SetupDataINI.SetValueINI(NomItem, "VALUE", Valeur) Then Throw New IO.IOException("Echec de l'écriture du fichier de setup.")
                             End If
                         ElseIf TypeOf Ctrl Is ComboBox Then
                             If Main.AvailableSetupsItemsForCurrentCar.Contains(NomItem) Then
                                 Dim Combo As ComboBox = CType(Ctrl, ComboBox)
                                 ' With nothing selected this is -1, and -1 is what gets written.
                                 Dim Index As Integer = Combo.SelectedIndex
-                                SetupDataINI.SetValueINI(NomItem, "VALUE", Index)
+                                If Not SetupDataINI.SetValueINI(NomItem, "VALUE", Index) Then Throw New IO.IOException("Echec de l'écriture du fichier de setup.")
                             End If
                         End If
                     End If
@@ -265,19 +266,20 @@ Partial Public Class frmMain
                             If Main.AvailableSetupsItemsForCurrentCar.Contains(NomItem) Then
                                 Dim Num As NumericUpDown = CType(Ctrl, NumericUpDown)
                                 Dim Valeur As Integer = Convert.ToInt32(Num.Value)
-                                FichierINI.SetValueINI(NomItem, "VALUE", Valeur)
+                                If Not FichierINI.SetValueINI(NomItem, "VALUE", Valeur) Then Throw New IO.IOException("Echec de l'écriture du fichier de setup.")
                             End If
                         ElseIf TypeOf Ctrl Is ComboBox Then
                             If Main.AvailableSetupsItemsForCurrentCar.Contains(NomItem) Then
                                 Dim Combo As ComboBox = CType(Ctrl, ComboBox)
                                 Dim Index As Integer = Combo.SelectedIndex
-                                FichierINI.SetValueINI(NomItem, "VALUE", Index)
+                                If Not FichierINI.SetValueINI(NomItem, "VALUE", Index) Then Throw New IO.IOException("Echec de l'écriture du fichier de setup.")
                             End If
                         End If
                     End If
                 Next
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erreur de sauvegarde fichier", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
         Me.Cursor = Cursors.Default
     End Sub
@@ -367,6 +369,7 @@ Partial Public Class frmMain
 
             End Using
         Catch ex As Exception
+            MessageBox.Show("Fichier inaccessible." & ex.Message)
         End Try
 
     End Sub

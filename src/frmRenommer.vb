@@ -34,11 +34,13 @@ Public Class frmRenommer
         ' The target stays in the setup's car and track folder; only the typed file name changes.
         Dim NewSetup As New SetupFileInfo(Setup.SetupsPath & "\" & _Setup.CarName & "\" & _Setup.TrackName & "\" & tbSetupFile.Text)
         Try
-            ' File.Move fails when the target name already exists; the error is shown, not thrown.
+            ' File.Move fails when the target name already exists; the error is shown, not thrown,
+            ' and the dialog does not answer OK.
             System.IO.File.Move(_Setup.FullPath, NewSetup.FullPath)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Erreur d'écriture", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.DialogResult = DialogResult.None
         End Try
 
     End Sub

@@ -26,6 +26,8 @@ Public Class ClassFileINITests
         Dim nul As clsFileINI.NullValueINI = clsFileINI.NullValueINI.Allow
         Assert.Null(ini.GetValueINI(Of String)("S", "absente", nul))
         Assert.Equal(clsFileINI.NullValueINI.IsNull, nul)
+        nul = clsFileINI.NullValueINI.Allow
+        Assert.Equal(0, ini.GetValueINI(Of Integer)("S", "absente", nul))
         Assert.Throws(Of INIExceptionUnableToConvertValue)(Sub() ini.GetValueINI(Of Integer)("S", "n"))
         Assert.Equal(7, ini.GetValueINI("S", "absente", 7))
     End Sub
@@ -52,14 +54,17 @@ Public Class ClassFileINITests
     End Sub
 
     <Fact>
-    Public Sub UnNomSimpleSEcritSousLeDossierDuProgrammeUnCheminCompletLaOuIlEst()
+    Public Sub UnNomSimpleSEcritDansLeFichierLuDuDossierDeTravail()
         Dim nom As String = Path.GetFileName(Fichier)
         Try
-            Call New clsFileINI(nom).AddSection("S")
-            Call New clsFileINI(Fichier).AddSection("S")
-            Assert.True(File.Exists(Path.Combine(Application.StartupPath, nom)))
-            Assert.True(File.Exists(Fichier))
+            File.WriteAllText(nom, "[S]" & vbLf & "a=1" & vbLf, Encoding.Unicode)
+            Call New clsFileINI(nom).SetValueINI("S", "b", 2)
+            Dim relu As New clsFileINI(nom)
+            Assert.Equal(1, relu.GetValueINI(Of Integer)("S", "a"))
+            Assert.Equal(2, relu.GetValueINI(Of Integer)("S", "b"))
+            Assert.False(File.Exists(Path.Combine(Application.StartupPath, nom)))
         Finally
+            File.Delete(nom)
             File.Delete(Path.Combine(Application.StartupPath, nom))
         End Try
     End Sub

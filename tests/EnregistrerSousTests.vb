@@ -35,6 +35,11 @@ Public Class EnregistrerSousTests
         Assert.Equal(55, Fuel(D.Chemin(D.Voiture1, "spa", "copie.ini")))
         Assert.Equal(42, Fuel(D.Chemin(D.Voiture1, "monza", "rapide.ini")))
         Assert.Equal({"copie.ini", "rapide.ini"}, D.NomsListes(f))
+
+        ' Un nom dans un sous-dossier absent ne peut pas s'écrire : l'échec est affiché.
+        Dim titres As List(Of String) = DonneesTest.FermerMessage()
+        EnregistrerSous("spa", "absent\x.ini")
+        Assert.Equal({"Erreur de sauvegarde fichier"}, titres)
     End Sub
 
     <Fact>

@@ -19,6 +19,12 @@ Public Class EnregistrerTests
         Dim relu As New clsFileINI(fichier, Encoding.ASCII)
         Assert.Equal(55, relu.GetValueINI(Of Integer)("FUEL", "VALUE"))
         Assert.Equal(0, relu.GetValueINI(Of Integer)("TYRES", "VALUE"))
+
+        ' Le dossier du circuit a disparu : l'échec de l'écriture est affiché.
+        Directory.Delete(Path.GetDirectoryName(fichier), True)
+        Dim titres As List(Of String) = DonneesTest.FermerMessage()
+        f.btnEnregistrer.PerformClick()
+        Assert.Equal({"Erreur de sauvegarde fichier"}, titres)
     End Sub
 
     <Fact>

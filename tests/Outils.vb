@@ -116,6 +116,19 @@ Public Class DonneesTest
         minuterie.Start()
     End Sub
 
+    ''' <summary>
+    ''' Ferme la prochaine boîte de message et ajoute son titre à la liste rendue.
+    ''' </summary>
+    Public Shared Function FermerMessage() As List(Of String)
+        Dim titres As New List(Of String)
+        SurDialogue("MessageBoxForm",
+            Sub(message As Form)
+                titres.Add(message.Text)
+                message.Close()
+            End Sub)
+        Return titres
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In _Formulaires
             f.Close()

@@ -32,19 +32,15 @@ Public Class RenommerTests
     <Fact>
     Public Sub UnNomPrisAfficheErreurDEcritureEtGardeLesDeuxFichiers()
         D.EcrireSetup(D.Voiture1, "monza", "pris.ini", "FUEL=5")
-        Dim titre As String = Nothing
-        DonneesTest.SurDialogue("MessageBoxForm",
-            Sub(message As Form)
-                titre = message.Text
-                message.Close()
-            End Sub)
+        Dim titres As List(Of String) = DonneesTest.FermerMessage()
         Renommer(
             Sub(r As frmRenommer)
                 r.tbSetupFile.Text = "pris.ini"
                 r.btnOK.PerformClick()
+                r.btnAnnuler.PerformClick()
             End Sub)
 
-        Assert.Equal("Erreur d'écriture", titre)
+        Assert.Equal({"Erreur d'écriture"}, titres)
         Assert.True(File.Exists(D.Chemin(D.Voiture1, "monza", "rapide.ini")))
         Assert.True(File.Exists(D.Chemin(D.Voiture1, "monza", "pris.ini")))
     End Sub
