@@ -142,7 +142,6 @@ Public Class clsFileINI
         If section = Nothing Or key = Nothing Then Throw New Exception("Un argument ne peut pas être 'Null'")
         Dim obj As Object = Nothing
         Dim _Type As Type = GetType(T)
-        Dim _TypeCode As TypeCode = Type.GetTypeCode(GetType(T))
         ' Checked before calling Item, because Item would create the section and save the file.
         If _Sections.ContainsKey(section) Then
             obj = Me.Item(section).GetKey(key)
@@ -212,11 +211,8 @@ Public Class clsFileINI
     Private newline As String = System.Environment.NewLine
 
     Private Sub Save()
-        Dim aStreamWriter As System.IO.StreamWriter
-        aStreamWriter = Nothing
         ' The file is written where it was read, a bare file name in the working folder.
-        Dim s As String = _strFileName
-        aStreamWriter = New System.IO.StreamWriter(s, False, _TextEncoding)
+        Dim aStreamWriter As New System.IO.StreamWriter(_strFileName, False, _TextEncoding)
         Try
             Dim Key As Object
             Dim o As Section
@@ -246,7 +242,6 @@ Public Class clsFileINI
         _Sections = New Hashtable
 
         Dim _read As String
-        Dim s As String = System.Windows.Forms.Application.StartupPath & "\" & _strFileName
         ' Opened for reading only, so a read-only file, or one in a read-only folder, loads too.
         Dim read As New System.IO.StreamReader(System.IO.File.Open(fileName, IO.FileMode.OpenOrCreate, IO.FileAccess.Read), _TextEncoding)
         _read = read.ReadToEnd
@@ -269,11 +264,11 @@ Public Class clsFileINI
                     ' Split limit 2: "a=b=c" gives key "a" and value "b=c". A line without '=' has
                     ' no element 1, so the load throws.
                     Dim splitData As String() = currentRow.Split(New Char() {"="c}, 2)
-                    Dim property_Renamed As String = splitData(0)
+                    Dim key As String = splitData(0)
                     Dim value As String = splitData(1)
                     ' A key line before the first header falls into section "", which AddSection
                     ' rejects, so the load throws.
-                    Me.Item(CurrentSection).SetKey(property_Renamed, value)
+                    Me.Item(CurrentSection).SetKey(key, value)
                 End If
             End If
         Next
