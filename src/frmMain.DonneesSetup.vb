@@ -11,7 +11,7 @@ Partial Public Class frmMain
         Main.AvailableSetupsItemsForCurrentCar.Clear()
         Dim FichierINI As String = Me.TryToGetKeyINI(Of String)(Main.SysCarsINI, CarName, "File_INI", clsFileINI.NullValueINI.NotAllow)
         ' A missing or empty File_INI entry for the car falls back to the generic system file.
-        If FichierINI = Nothing Then FichierINI = "GenericSysSetup.ini"
+        If FichierINI = Nothing Then FichierINI = GENERICSYSSETUP_INI
         Try
             Dim SysSetupINI As New clsFileINI(Application.StartupPath & "\" & FichierINI, Nothing)
             For Each NomItem As String In SetupData.DicoSetupItems
@@ -68,7 +68,7 @@ Partial Public Class frmMain
                 Next
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.Message, String.Format("Erreur de chargement fichier: {0}", "GenericSysSetup.ini"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show(ex.Message, String.Format("Erreur de chargement fichier: {0}", GENERICSYSSETUP_INI), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             ' The cursor is restored here because the Return skips the reset after the Try.
             Me.Cursor = Cursors.Default
             Return
@@ -87,7 +87,7 @@ Partial Public Class frmMain
         Main.CurrentSetup = New Setup(CarName)
         Main.CurrentSetup.SetupData = New SetupData()
         Dim FichierINI As String = Me.TryToGetKeyINI(Of String)(Main.SysCarsINI, CarName, "File_INI", clsFileINI.NullValueINI.NotAllow)
-        If FichierINI = Nothing Then FichierINI = "GenericSysSetup.ini"
+        If FichierINI = Nothing Then FichierINI = GENERICSYSSETUP_INI
         Dim SysSetupINI As New clsFileINI(Application.StartupPath & "\" & FichierINI, Nothing)
         For Each NomItem As String In SetupData.DicoSetupItems
             Dim NouvelItem As New SetupItem(NomItem)
@@ -289,10 +289,6 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnEnregistrerSous_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEnregistrerSous.Click
-        If lbSetups.SelectedIndex >= 0 Then
-            Dim NomSetup As String = lbSetups.SelectedItem.ToString()
-            Dim InfoSetup As New SetupFileInfo(NomSetup)
-        End If
         Dim f As New frmSaveAs(Main.CurrentSetup)
         Dim r As DialogResult = f.ShowDialog()
         If r <> Windows.Forms.DialogResult.OK Then Exit Sub

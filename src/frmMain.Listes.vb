@@ -1,12 +1,12 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Nothing is loaded at startup, so both save buttons start disabled.
         btnEnregistrer.Enabled = False
         btnEnregistrerSous.Enabled = False
         LoadListesCarsAndTracks()
-        SysCarsINI = New clsFileINI("SysCars.ini", Nothing)
+        SysCarsINI = New clsFileINI(SYSCARS_INI, Nothing)
     End Sub
 
     ''' <summary>
@@ -72,8 +72,7 @@ Partial Public Class frmMain
         If e.Button <> MouseButtons.Right Then Exit Sub
         ' The menu opens only when an item is already selected, so its actions apply to the
         ' current selection.
-        Dim m As Integer = lbSetups.SelectedIndex
-        If m >= 0 Then
+        If lbSetups.SelectedIndex >= 0 Then
             ContextMenuStrip1.Show(MousePosition)
         End If
     End Sub
@@ -120,9 +119,7 @@ Partial Public Class frmMain
         For Each F As String In IO.Directory.GetFiles(Folder)
             Dim SFI As New System.IO.FileInfo(F)
             Dim sFile As String = SFI.Name
-            Dim sFname As String = IO.Path.GetFileNameWithoutExtension(F)
             Dim ext As String = IO.Path.GetExtension(F).ToLower
-            Dim sCar As String = IO.Path.GetFileName(Folder)
             ' The extension is lowercased, so ".INI" files also match. The "last.ini" check is
             ' case-sensitive. The full path is listed, and that path is what
             ' lbSetups_SelectedIndexChanged passes to LoadSetupData2.
