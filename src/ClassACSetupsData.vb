@@ -30,7 +30,7 @@ Public Class SetupSys
                 Next
             End If
         Next
-        Throw New Exception(String.Format("Section/clé introuvable"))
+        Throw New Exception("Section/clé introuvable")
     End Function
 
     Public Sub Add(SectionName As String, KeyName As String, ValMin As Integer, ValMax As Integer, ValPas As Integer)
@@ -236,15 +236,15 @@ Public Class OldSetupSysKey
     Public Sub New(ByVal KeyName As String)
         _KeyName = KeyName
     End Sub
-    Public Sub New(ByVal KeyName As String, Optional ByVal Min As Integer = 0, Optional ByVal Max As Integer = 0, Optional ByVal Step1 As Integer = 0)
+    Public Sub New(ByVal KeyName As String, Optional ByVal Min As Integer = 0, Optional ByVal Max As Integer = 0, Optional ByVal Pas As Integer = 0)
         Me.New(KeyName)
         _Min = Min
         _Max = Max
-        _Step1 = Step1
+        _Pas = Pas
     End Sub
 
     Private _KeyName As String
-    Private _Min, _Max, _Step1 As Integer
+    Private _Min, _Max, _Pas As Integer
 
 
     Public Property KeyName() As String
@@ -271,12 +271,12 @@ Public Class OldSetupSysKey
             _Max = value
         End Set
     End Property
-    Public Property Step1() As Integer
+    Public Property Pas() As Integer
         Get
-            Return _Step1
+            Return _Pas
         End Get
         Set(ByVal value As Integer)
-            _Step1 = value
+            _Pas = value
         End Set
     End Property
 
