@@ -125,15 +125,15 @@ Public Class SetupFileInfo
     End Property
 
     Private Function GetMetaDataFromPath(Path As String) As String()
-        Dim x As String
+        Dim CheminRelatif As String
         ' Skips the root and its separator without checking that the path starts with it. Example:
         ' SetupsPath & "\car1\track1\fast.ini" gives "car1\track1\fast.ini", then {"car1",
         ' "track1", "fast.ini"}. "/" separates too, as Mono lists SetupsPath\car1\track1/fast.ini.
         ' A path shorter than the root throws.
-        x = Path.Substring(Setup.SetupsPath.Length + 1)
-        Dim y As String() = x.Split("\"c, "/"c)
-        If y.Length = 3 Then
-            Return y
+        CheminRelatif = Path.Substring(Setup.SetupsPath.Length + 1)
+        Dim Parties As String() = CheminRelatif.Split("\"c, "/"c)
+        If Parties.Length = 3 Then
+            Return Parties
         End If
         Return Nothing
     End Function
