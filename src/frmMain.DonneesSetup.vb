@@ -255,33 +255,19 @@ Partial Public Class frmMain
         SaveSetupsData(FichierINI)
     End Sub
 
+    ''' <summary>
+    ''' Loads the setup file, or starts it empty when it does not exist yet, then writes the shown
+    ''' values through SaveSetupsData(clsFileINI). A file that fails to load is reported the same way.
+    ''' </summary>
     Private Sub SaveSetupsData(ByVal SetupFile As String)
-        Me.Cursor = Cursors.WaitCursor
+        Dim FichierINI As clsFileINI
         Try
-            Dim FichierINI As New clsFileINI(SetupFile, System.Text.Encoding.ASCII)
-            For Each NomItem As String In SetupData.DicoSetupItems
-                For Each Ctrl As Control In GroupBox1.Controls
-                    If Ctrl.Name = NomItem Then
-                        If TypeOf Ctrl Is NumericUpDown Then
-                            If Main.AvailableSetupsItemsForCurrentCar.Contains(NomItem) Then
-                                Dim Num As NumericUpDown = CType(Ctrl, NumericUpDown)
-                                Dim Valeur As Integer = Convert.ToInt32(Num.Value)
-                                If Not FichierINI.SetValueINI(NomItem, "VALUE", Valeur) Then Throw New IO.IOException("Echec de l'écriture du fichier de setup.")
-                            End If
-                        ElseIf TypeOf Ctrl Is ComboBox Then
-                            If Main.AvailableSetupsItemsForCurrentCar.Contains(NomItem) Then
-                                Dim Combo As ComboBox = CType(Ctrl, ComboBox)
-                                Dim Index As Integer = Combo.SelectedIndex
-                                If Not FichierINI.SetValueINI(NomItem, "VALUE", Index) Then Throw New IO.IOException("Echec de l'écriture du fichier de setup.")
-                            End If
-                        End If
-                    End If
-                Next
-            Next
+            FichierINI = New clsFileINI(SetupFile, System.Text.Encoding.ASCII)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Erreur de sauvegarde fichier", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            Return
         End Try
-        Me.Cursor = Cursors.Default
+        SaveSetupsData(FichierINI)
     End Sub
 
     Private Sub btnEnregistrer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEnregistrer.Click
